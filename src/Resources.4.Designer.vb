@@ -1,8 +1,6 @@
 Namespace My.Resources
 
-    Friend Module Resources
-
-        Private resourceCulture As Global.System.Globalization.CultureInfo
+    Partial Friend Module Resources
 
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
