@@ -4,9 +4,6 @@ Option Explicit On
 
 Namespace My.Resources
     
-    '''<summary>
-    '''  A strongly-typed resource class, for looking up localized strings, etc.
-    '''</summary>
     Partial Friend Module Resources
 
         '''<summary>

@@ -5,9 +5,6 @@ Imports System
 
 Namespace My.Resources
     
-    '''<summary>
-    '''  A strongly-typed resource class, for looking up localized strings, etc.
-    '''</summary>
     Partial Friend Module Resources
         
         '''<summary>

@@ -3,9 +3,6 @@ Option Explicit On
 
 Namespace My.Resources
     
-    '''<summary>
-    '''  Clase de recurso fuertemente tipado, para buscar cadenas traducidas, etc.
-    '''</summary>
     Partial Friend Module Resources
         
         '''<summary>
